@@ -22,7 +22,7 @@ Public Class Form1Tests
         form.btnAddStudent.PerformClick()
     End Sub
 
-    ' Clicks Print ID Card with a preview controller, so that no printer is needed.
+    ' Clicks Print ID Card with a preview controller, so that the page is drawn to an image, not sent to the printer.
     Private Function PrintPage(ByRef margin As Rectangle) As Bitmap
         Dim controller As New PreviewPrintController()
         Dim bounds As Rectangle
