@@ -2,6 +2,8 @@ Imports System.Drawing.Printing
 
 Public Class Form1
     Private studentList As New List(Of Student)()
+    ' The first student of the page that PrintPage draws next.
+    Private nextPrintIndex As Integer = 0
 
     Private Sub btnAddStudent_Click(sender As Object, e As EventArgs) Handles btnAddStudent.Click
         ' Create a new student object
@@ -40,8 +42,10 @@ Public Class Form1
 
         ' Show the dialog and load the selected image into the PictureBox
         If openFileDialog1.ShowDialog() = DialogResult.OK Then
-            ' The file stays locked while this image is in use.
+            ' The file stays locked while this image is in use; a photo picked before it is released.
+            Dim earlierPhoto As Image = PictureBox1.Image
             PictureBox1.Image = Image.FromFile(openFileDialog1.FileName)
+            earlierPhoto?.Dispose()
         End If
     End Sub
 
@@ -49,9 +53,13 @@ Public Class Form1
         PrintDocument1.Print()
     End Sub
 
+    Private Sub PrintDocument1_BeginPrint(sender As Object, e As PrintEventArgs) Handles PrintDocument1.BeginPrint
+        nextPrintIndex = 0
+    End Sub
+
     ''' <summary>
-    ''' Draws at most twelve cards in a 3 by 4 grid, always starting from the first student in the
-    ''' list, so every call produces the same single page.
+    ''' Draws up to twelve cards in a 3 by 4 grid, starting after the students of the pages before,
+    ''' and asks for another page while students are left.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' Set the dimensions of each ID card
@@ -62,7 +70,7 @@ Public Class Form1
         Dim cardHeight As Integer = CInt(e.MarginBounds.Height / 4)
 
         ' Loop through each student and print the ID card
-        Dim currentStudentIndex As Integer = 0
+        Dim currentStudentIndex As Integer = nextPrintIndex
         For row As Integer = 0 To 3
             For col As Integer = 0 To 2
                 ' With an empty list nothing is drawn, but a blank page is still printed.
@@ -81,11 +89,13 @@ Public Class Form1
                 e.Graphics.DrawRectangle(Pens.Black, left, top, cardWidth, cardHeight)
 
                 ' Draw the student details on the ID card
-                e.Graphics.DrawString("Name: " & currentStudent.Name, New Font("Arial", 10), Brushes.Black, left + 10, top + 10)
-                e.Graphics.DrawString("Standard: " & currentStudent.Standard, New Font("Arial", 10), Brushes.Black, left + 10, top + 30)
-                e.Graphics.DrawString("Class: " & currentStudent.Class, New Font("Arial", 10), Brushes.Black, left + 10, top + 50)
-                e.Graphics.DrawString("Birthdate: " & currentStudent.Birthdate.ToShortDateString(), New Font("Arial", 10), Brushes.Black, left + 10, top + 70)
-                e.Graphics.DrawString("Aadhar Number: " & currentStudent.AadharNumber, New Font("Arial", 10), Brushes.Black, left + 10, top + 90)
+                Using cardFont As New Font("Arial", 10)
+                    e.Graphics.DrawString("Name: " & currentStudent.Name, cardFont, Brushes.Black, left + 10, top + 10)
+                    e.Graphics.DrawString("Standard: " & currentStudent.Standard, cardFont, Brushes.Black, left + 10, top + 30)
+                    e.Graphics.DrawString("Class: " & currentStudent.Class, cardFont, Brushes.Black, left + 10, top + 50)
+                    e.Graphics.DrawString("Birthdate: " & currentStudent.Birthdate.ToShortDateString(), cardFont, Brushes.Black, left + 10, top + 70)
+                    e.Graphics.DrawString("Aadhar Number: " & currentStudent.AadharNumber, cardFont, Brushes.Black, left + 10, top + 90)
+                End Using
 
                 ' Draw the student photo on the ID card
                 If currentStudent.Photo IsNot Nothing Then
@@ -96,6 +106,8 @@ Public Class Form1
                 currentStudentIndex += 1
             Next
         Next
+        nextPrintIndex = currentStudentIndex
+        e.HasMorePages = currentStudentIndex < studentList.Count
     End Sub
 
     Private Sub ButtonPrintPreview_Click(sender As Object, e As EventArgs) Handles ButtonPrintPreview.Click

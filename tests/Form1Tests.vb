@@ -22,15 +22,15 @@ Public Class Form1Tests
         form.btnAddStudent.PerformClick()
     End Sub
 
-    ' Clicks Print ID Card with a preview controller, so that the page is drawn to an image, not sent to the printer.
-    Private Function PrintPage(ByRef margin As Rectangle) As Bitmap
+    ' Clicks Print ID Card with a preview controller, so that the pages are drawn to images, not sent to the printer.
+    Private Function PrintPages(ByRef margin As Rectangle) As Bitmap()
         Dim controller As New PreviewPrintController()
         Dim bounds As Rectangle
         AddHandler form.PrintDocument1.PrintPage, Sub(s, e) bounds = e.MarginBounds
         form.PrintDocument1.PrintController = controller
         form.btnPrint.PerformClick()
         margin = bounds
-        Return New Bitmap(Assert.Single(controller.GetPreviewPageInfo()).Image)
+        Return Array.ConvertAll(controller.GetPreviewPageInfo(), Function(info) New Bitmap(info.Image))
     End Function
 
     Private Shared Function HasInk(page As Bitmap, left As Integer, top As Integer, width As Integer, height As Integer) As Boolean
@@ -77,7 +77,7 @@ Public Class Form1Tests
         AddStudent("Ravi", photo)
 
         Dim margin As Rectangle
-        Dim page = PrintPage(margin)
+        Dim page = Assert.Single(PrintPages(margin))
         Dim width = CInt(margin.Width / 3), height = CInt(margin.Height / 4)
         For card = 0 To 2
             Dim left = margin.Left + card * width, top = margin.Top
@@ -109,19 +109,24 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub PrintGivesABlankPageForNoStudentsAndTwelveCardsAtMost()
+    Public Sub PrintGivesABlankPageForNoStudentsAndTwelveCardsAPage()
         Dim margin As Rectangle
-        Dim blank = PrintPage(margin)
+        Dim blank = Assert.Single(PrintPages(margin))
         Assert.False(HasInk(blank, 0, 0, blank.Width, blank.Height))
 
         For i = 1 To 13
             AddStudent("Student " & i)
         Next
-        Dim page = PrintPage(margin)
+        Dim pages = PrintPages(margin)
+        Assert.Equal(2, pages.Length)
+        Dim page = pages(0)
         Dim width = CInt(margin.Width / 3), height = CInt(margin.Height / 4)
         Dim lastLeft = margin.Left + 2 * width, lastTop = margin.Top + 3 * height
         Assert.True(HasInk(page, lastLeft + width \ 2, lastTop, 1, 1))
         Assert.True(HasInk(page, lastLeft + 10, lastTop + 12, 60, 8))
         Assert.False(HasInk(page, margin.Left, margin.Bottom + 2, margin.Width, page.Height - margin.Bottom - 2))
+        ' The thirteenth student gets the first card of the second page, and the only one.
+        Assert.True(HasInk(pages(1), margin.Left + 10, margin.Top + 12, 60, 8))
+        Assert.False(HasInk(pages(1), margin.Left + width + 10, margin.Top, width - 20, height))
     End Sub
 End Class
