@@ -63,7 +63,6 @@ Public Class Form1
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' Set the dimensions of each ID card
-        Dim cardsPerPage As Integer = 12
         ' CInt rounds the division, so cards can overrun the margin slightly: a 650-wide margin
         ' gives 217 per card and 651 for three.
         Dim cardWidth As Integer = CInt(e.MarginBounds.Width / 3)
