@@ -78,7 +78,7 @@ Public Class Form1Tests
 
         Dim margin As Rectangle
         Dim page = Assert.Single(PrintPages(margin))
-        Dim width = CInt(margin.Width / 3), height = CInt(margin.Height / 4)
+        Dim width = CInt(margin.Width / 3)
         For card = 0 To 2
             Dim left = margin.Left + card * width, top = margin.Top
             Dim drawn = card < 2
